@@ -104,6 +104,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SettingsPointBothConnectionsAtTheSameDatabase()
+        Dim userConnection As New Common.DbConnectionStringBuilder() With {.ConnectionString = My.Settings.ConStr}
+        Dim appConnection As New Common.DbConnectionStringBuilder() With {.ConnectionString = My.Settings.dbConnectionString}
+        Assert.Equal("Microsoft.Jet.OLEDB.4.0", CStr(userConnection("Provider")))
+        Assert.Equal(CStr(appConnection("Data Source")), CStr(userConnection("Data Source")))
+    End Sub
+
+    <Fact>
     Public Sub TypedRowEventsFireWithTheRowAndActionInOrder()
         Dim log As New List(Of String)
         Dim register As New Sherkat.dbDataSet()
