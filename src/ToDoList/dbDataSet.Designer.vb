@@ -154,8 +154,7 @@ Public Class dbDataSet
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
         Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
         stream.Position = 0
-        Dim result As Global.System.Xml.Schema.XmlSchema = Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
-        Return result
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
