@@ -403,9 +403,9 @@ Public Class dbDataSet
             Me.columnmovedown = New Global.System.Data.DataColumn("movedown", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmovedown)
             Me.columnitemtodo.MaxLength = 1000
-            Me.columnremoveitem.DefaultValue = CType("Remove",String)
-            Me.columnmoveup.DefaultValue = CType("Up",String)
-            Me.columnmovedown.DefaultValue = CType("Down",String)
+            Me.columnremoveitem.DefaultValue = "Remove"
+            Me.columnmoveup.DefaultValue = "Up"
+            Me.columnmovedown.DefaultValue = "Down"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
